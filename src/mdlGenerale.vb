@@ -17,6 +17,12 @@ Module mdlGenerale
     Public MSQL_Group As String = String.Empty
     Public MSQL_Master As String = String.Empty
 
+    Public LABEL_HEADER_1 As String = "MENU' DEL GIORNO"
+    Public LABEL_CATEGORIA_1 As String = "ANTIPASTI"
+    Public LABEL_CATEGORIA_2 As String = "PRIMI"
+    Public LABEL_CATEGORIA_3 As String = "SECONDI"
+    Public LABEL_FOOTER_1 As String = "PANE € 2,00 AL PZ - CONTENITORE ASPORTO € 1,5 AL PZ"
+
     <STAThread()>
     Public Sub Main()
 
