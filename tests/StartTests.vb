@@ -44,11 +44,11 @@ Public Class StartTests
         start.EnvironmentVariables("MONO_IOMAP") = "all"
         Dim watch = Stopwatch.StartNew()
         Using program = Process.Start(start)
-            Assert.True(program.WaitForExit(30000))
+            Assert.True(program.WaitForExit(10000))
             Assert.Equal(0, program.ExitCode)
         End Using
         ' Its message closes itself after 2.5 seconds.
-        Assert.InRange(watch.ElapsedMilliseconds, 2500, 30000)
+        Assert.InRange(watch.ElapsedMilliseconds, 2500, 10000)
         Directory.Delete(folder, True)
     End Sub
 
