@@ -8,16 +8,13 @@ Public Class StartTests
     Public Sub MainShowsTheBoardOnTheWholeScreenUnderItalianCulture()
         Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
         Dim seen As String = Nothing
-        ' Main waits on the board: a timer reads it, then closes it. Maximized, it covers the screen.
-        Dim t As New Timer With {.Interval = 1000}
-        AddHandler t.Tick, Sub()
-                               Dim board = Application.OpenForms.OfType(Of frmMain).FirstOrDefault()
-                               If board Is Nothing Then Return
-                               t.Dispose()
-                               seen = String.Join(" ", board.Bounds = Screen.PrimaryScreen.Bounds, board.lblpre_01.Text, Threading.Thread.CurrentThread.CurrentCulture.Name)
-                               board.Close()
-                           End Sub
-        t.Start()
+        ' Main waits on the board: it is read, then closed. Maximized, it covers the screen once the
+        ' window manager has placed it.
+        Answer(Sub(board)
+                   Wait(1000)
+                   seen = String.Join(" ", board.Bounds = Screen.PrimaryScreen.Bounds, CType(board, frmMain).lblpre_01.Text, Threading.Thread.CurrentThread.CurrentCulture.Name)
+                   board.Close()
+               End Sub)
         Main()
         Assert.Equal("True #0007 it-IT", seen)
     End Sub
