@@ -91,8 +91,7 @@ Public Class frmMain
 
                     If myRow("GuidCloud").ToString.Contains("WSIMPACT") Then sValue = "ORDINE A"
 
-                    ' Only the first ready row in Progressivo_Giornaliero order gets lblready_01.
-                    ' Later rows land on a label that is not on the form.
+                    ' The ready rows share lblready_01, in Progressivo_Giornaliero order.
                     boxReadyAdd(myRow("id_sys").ToString, mySigla.ToUpper)
                     If Not colReady.Contains("K" & myRow("id_sys").ToString) Then
                         ' The pieces are joined without spaces, for example "ORDINE7PRONTO ".
@@ -197,6 +196,11 @@ Public Class frmMain
         b.Name = "x"
 
         If lblready_01.Visible = False And b.Name = "x" Then b = lblready_01
+        ' A further ready order is added after those already on the label.
+        If b.Name = "x" Then
+            b = lblready_01
+            sValue = b.Text & " " & sValue
+        End If
 
         b.Visible = True
         b.BackColor = m_app_ready_backcolor

@@ -48,7 +48,7 @@ Public Class BoardTests
             Scan(board, "NFO_7")
             Assert.Equal("", board.txtBarcode.Text)
             Assert.Equal({"#A-0011"}, Tiles(board))
-            Assert.Equal("#0007", board.lblready_01.Text)
+            Assert.Equal("#0007 #0015", board.lblready_01.Text)
         End Using
         Dim ordine = Order("SELECT Note, Data_Asporto FROM Tavoli_Ordini WHERE id_sys=7")
         Assert.Equal("READY", ordine("Note"))
@@ -87,7 +87,7 @@ Public Class BoardTests
             board.Show()
             Raise(board, "OnClick", EventArgs.Empty)
             Assert.Equal({"#A-0011"}, Tiles(board))
-            Assert.Equal("#0007", board.lblready_01.Text)
+            Assert.Equal("#0007 #0015", board.lblready_01.Text)
         End Using
     End Sub
 
