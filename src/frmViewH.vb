@@ -207,8 +207,8 @@ Public Class frmViewH
             If bolFound = True Then
                 ct.Label = CStr(drw("Articolo").ToString.ToUpper)
                 ' FormatNumber rounds to two decimals in the current regional format: 8.5 gives
-                ' 8,50 under Italian settings. An empty Listino1 makes it throw.
-                ct.Price = " € " & FormatNumber(CStr(drw("Listino1").ToString), 2)
+                ' 8,50 under Italian settings. An empty Listino1 gives 0, which shows blank.
+                ct.Price = " € " & FormatNumber(If(IsNumeric(drw("Listino1")), drw("Listino1"), 0), 2)
                 ct.Allergen = drw("Allergeni").ToString
             End If
 

@@ -1,5 +1,6 @@
 ''' <summary>
-''' The menu board frmViewH and its rows, on the ARTICOLI of orders.sql: MNU1, mnu25 and MNU02.
+''' The menu board frmViewH and its rows, on the ARTICOLI of orders.sql: MNU1, mnu25, MNU02 and MNU3
+''' (no price).
 ''' </summary>
 Public Class MenuTests
     Inherits ProgramTest
@@ -17,6 +18,7 @@ Public Class MenuTests
             Assert.Equal("PIZZA MARGHERITA| € 8,50|glutine, latte", Row(menu.ctPiatto1))
             Assert.Equal("PATATE| € 3,00|nessuno", Row(menu.ctPiatto25))
             Assert.Equal("||", Row(menu.ctPiatto2))
+            Assert.Equal("ACQUA||nessuno", Row(menu.ctPiatto3))
 
             menu.ctPiatto1.Label = "X"
             Raise(menu, "OnKeyDown", New KeyEventArgs(Keys.F10))
