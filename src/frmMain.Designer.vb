@@ -139,7 +139,7 @@ Partial Class frmMain
         Me.btnClose.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gainsboro
         Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnClose.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnClose.Location = New System.Drawing.Point(2352, 6)
+        Me.btnClose.Location = New System.Drawing.Point(1876, 6)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(38, 30)
         Me.btnClose.TabIndex = 68

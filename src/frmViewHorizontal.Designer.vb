@@ -98,7 +98,7 @@ Partial Class frmViewH
         Me.btnClose.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gainsboro
         Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnClose.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnClose.Location = New System.Drawing.Point(1456, 6)
+        Me.btnClose.Location = New System.Drawing.Point(980, 6)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(38, 30)
         Me.btnClose.TabIndex = 68
