@@ -154,7 +154,7 @@ Module mdlGenerale
 
         Try
             If oConnection Is Nothing Then
-                If Not getConnection(oCn, True) Then
+                If Not getConnection(oCn, bolErrorMessage) Then
                     Return oTable
                 End If
                 oDa = New SqlDataAdapter(strSQL, oCn)
