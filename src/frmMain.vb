@@ -243,7 +243,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub lblpre_10_Click(sender As Object, e As EventArgs) Handles lblpre_12.Click, lblpre_11.Click, lblpre_10.Click, lblpre_09.Click, lblpre_08.Click, lblpre_07.Click, lblpre_06.Click, lblpre_05.Click, lblpre_04.Click, lblpre_03.Click, lblpre_02.Click, lblpre_01.Click
+    Private Sub lblpre_Click(sender As Object, e As EventArgs) Handles lblpre_12.Click, lblpre_11.Click, lblpre_10.Click, lblpre_09.Click, lblpre_08.Click, lblpre_07.Click, lblpre_06.Click, lblpre_05.Click, lblpre_04.Click, lblpre_03.Click, lblpre_02.Click, lblpre_01.Click
 
         Dim sValue As String = String.Empty
 

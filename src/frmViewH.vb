@@ -8,7 +8,7 @@ Public Class frmViewH
 
 #Region "Subroutine, Functions"
 
-    Private Sub frmMain_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmViewH_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         ' Key code 121 is F10. The designer sets KeyPreview, so the form sees the key even when a
         ' child control has focus.
@@ -26,7 +26,7 @@ Public Class frmViewH
 
     End Sub
 
-    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmViewH_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Paints the form before the connection attempt so the screen is not blank while the wait
         ' cursor shows.
         Me.Refresh()
