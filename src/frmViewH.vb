@@ -10,9 +10,8 @@ Public Class frmViewH
 
     Private Sub frmViewH_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
-        ' Key code 121 is F10. The designer sets KeyPreview, so the form sees the key even when a
-        ' child control has focus.
-        If e.KeyCode = 121 Then '121 = F10
+        ' The designer sets KeyPreview, so the form sees F10 even when a child control has focus.
+        If e.KeyCode = Keys.F10 Then
             CompilaMenu()
         End If
 
@@ -76,7 +75,7 @@ Public Class frmViewH
 
             Dim bolFound As Boolean = False
 
-            Dim ct As New ctRow
+            Dim ct As ctRow = Nothing
             ' The match ignores case, so mnu1 fills row 1, while MNU01 fills nothing. By screen
             ' position, rows 1-5 are antipasti, 6-12 primi, 13-21 secondi and 22-25 contorni. If
             ' two articles share a code, the later one read wins.
@@ -205,7 +204,7 @@ Public Class frmViewH
 
 
             If bolFound = True Then
-                ct.Label = CStr(drw("Articolo").ToString.ToUpper)
+                ct.Label = drw("Articolo").ToString.ToUpper
                 ' FormatNumber rounds to two decimals in the current regional format: 8.5 gives
                 ' 8,50 under Italian settings. An empty Listino1 gives 0, which shows blank.
                 ct.Price = " € " & FormatNumber(If(IsNumeric(drw("Listino1")), drw("Listino1"), 0), 2)
