@@ -213,8 +213,6 @@ Public Class frmMain
 
     Private Sub txtBarcode_KeyDown(sender As Object, e As KeyEventArgs) Handles txtBarcode.KeyDown
 
-        Dim sValue As String = String.Empty
-
         Dim imyCode As Long = 0
         Dim sCode As String = String.Empty
 
@@ -245,8 +243,6 @@ Public Class frmMain
 
     Private Sub lblpre_Click(sender As Object, e As EventArgs) Handles lblpre_12.Click, lblpre_11.Click, lblpre_10.Click, lblpre_09.Click, lblpre_08.Click, lblpre_07.Click, lblpre_06.Click, lblpre_05.Click, lblpre_04.Click, lblpre_03.Click, lblpre_02.Click, lblpre_01.Click
 
-        Dim sValue As String = String.Empty
-
         Dim imyCode As Long = 0
 
         ' Tag holds the id_sys that boxPreAdd stored as a string.
@@ -264,8 +260,6 @@ Public Class frmMain
     ''' query does not apply getCheckOrder.
     ''' </summary>
     Private Sub frmMain_Click(sender As Object, e As EventArgs) Handles Me.Click
-
-        Dim sValue As String = String.Empty
 
         Dim imyCode As Long = 0
         Dim MyDataTable = getDataTable("SELECT TOP 1 Tavoli_Ordini.id_sys FROM Tavoli RIGHT JOIN Tavoli_Ordini ON  Tavoli_Ordini.Id_tav=Tavoli.Id_sys WHERE (Tavoli_Ordini.stato='A' OR Tavoli_Ordini.stato='D') AND (Tavoli_Ordini.Progressivo_Giornaliero>0) AND (Tavoli_Ordini.Note<>'READY')  ORDER BY Tavoli_Ordini.Progressivo_Giornaliero", "Table", Nothing, False)

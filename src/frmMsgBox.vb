@@ -1,4 +1,3 @@
-Imports System.Resources
 Public Class frmMsgBox
 
     Public m_Title As String

@@ -1,4 +1,3 @@
-Imports System.Data.Sql
 Imports System.Data.SqlClient
 ''' <summary>
 ''' Holds the database settings, the shared connection and helpers used by every form.
